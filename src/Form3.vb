@@ -13,7 +13,7 @@ Public Class Form3
         My.Settings.username = If(CheckBox1.Checked, ToolStripTextBox1.Text, "")
         My.Settings.password = If(CheckBox1.Checked, ToolStripTextBox2.Text, "")
         Try
-            Dim request As FtpWebRequest = CType(WebRequest.Create("ftp://" & TextBox1.Text & "/"), FtpWebRequest)
+            Dim request As WebRequest = WebRequest.Create("ftp://" & TextBox1.Text & "/")
             request.Method = WebRequestMethods.Ftp.ListDirectory
             request.Credentials = New NetworkCredential(ToolStripTextBox1.Text, ToolStripTextBox2.Text)
             request.GetResponse().Close()
