@@ -10,7 +10,7 @@ Public Class Language
     ''' Nothing happens when the greek setting is off; the English subs below restore the texts.
     ''' </summary>
     Public Sub greekf3()
-        If My.Settings.greek = True Then
+        If My.Settings.greek Then
             Form3.HelpToolStripMenuItem.Text = "Βοήθεια"
             Form3.LanguageToolStripMenuItem.Text = "Γλώσσα"
             Form3.AboutToolStripMenuItem.Text = "Σχετικά με το FTP-X"
@@ -30,7 +30,7 @@ Public Class Language
 
     End Sub
     Public Sub greekf2()
-        If My.Settings.greek = True Then
+        If My.Settings.greek Then
             Form2.Label1.Text = "Όνομα:"
             Form2.Label3.Text = "Θέμα:"
             Form2.Label4.Text = "Το Μήνυμα Σας: *"
@@ -40,7 +40,7 @@ Public Class Language
 
     End Sub
     Public Sub greekf1()
-        If My.Settings.greek = True Then
+        If My.Settings.greek Then
             Form1.ToolStripLabel2.Text = "Όνομα Χρήστη"
             Form1.ToolStripLabel3.Text = "Κωδικός"
             Form1.HelpToolStripMenuItem.Text = "Βοήθεια"
